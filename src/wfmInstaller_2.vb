@@ -99,7 +99,7 @@ Partial Public Class wfmInstaller_2
 			gsTenkai = Trim(Me.txtTenkai.Text)
 			' Dir on a path ending in a backslash returns the first file inside the folder, so
 			' both a missing folder and an existing empty folder are rejected.
-			If Right(gsTenkai, 1) <> "\" Then
+			If Strings.Right(gsTenkai, 1) <> "\" Then
 				s = gsTenkai & "\"
 			Else
 				s = gsTenkai
