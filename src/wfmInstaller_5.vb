@@ -93,6 +93,8 @@ Public Class wfmInstaller_5
 
         '終わるまで待つ
         objProcess.WaitForExit()
+        objProcess.StandardOutput.Close()
+        objProcess.Close()
 
         giEndFlg = 1
         forme.Show()
