@@ -1,7 +1,3 @@
-Imports System.Collections.Concurrent
-Imports System.Runtime.ExceptionServices
-Imports System.Threading
-
 ''' <summary>
 ''' Runs the wizard's forms on one thread of their own, as the program does, and answers the
 ''' message boxes they open.
