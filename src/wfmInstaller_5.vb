@@ -93,6 +93,7 @@ Public Class wfmInstaller_5
 
         '終わるまで待つ
         objProcess.WaitForExit()
+        ' Process.Close leaves an output that was read synchronously open, so it is closed first.
         objProcess.StandardOutput.Close()
         objProcess.Close()
 
