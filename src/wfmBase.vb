@@ -18,8 +18,7 @@ Public Class wfmBase
         'キャンセルボタン
         Dim Rtn As Integer
 
-        ' 36 is vbYesNo (4) plus vbQuestion (32), so the only replies are Yes or No.
-        Rtn = MsgBox("インストールは完了していません。終了してもよろしいですか？", 36, "MSDE2000 Installer")
+        Rtn = MsgBox("インストールは完了していません。終了してもよろしいですか？", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "MSDE2000 Installer")
 
         ' Every step inherits this handler. No leaves the wizard on its current step.
         If Rtn = vbYes Then
