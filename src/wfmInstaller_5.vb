@@ -61,27 +61,27 @@ Public Class wfmInstaller_5
 
 
         'コマンドライン作成
-        Dim gsComadLine As String = "SAPWD=" + Chr(34) + gsPassword + Chr(34)
-        gsComadLine = gsComadLine + " INSTANCENAME=" + Chr(34) + gsInstans + Chr(34)
-        gsComadLine = gsComadLine + " DISABLENETWORKPROTOCOLS=" + gsNetwork
+        Dim sCommandLine As String = "SAPWD=" + Chr(34) + gsPassword + Chr(34)
+        sCommandLine = sCommandLine + " INSTANCENAME=" + Chr(34) + gsInstans + Chr(34)
+        sCommandLine = sCommandLine + " DISABLENETWORKPROTOCOLS=" + gsNetwork
         ' Any mode other than "SQL" adds no SECURITYMODE switch, matching the Windows
         ' authentication label.
         If (gsMode = "SQL") Then
-            gsComadLine = gsComadLine + " SECURITYMODE=SQL"
+            sCommandLine = sCommandLine + " SECURITYMODE=SQL"
         End If
         If Not (gsDBSave = "") Then
-            gsComadLine = gsComadLine + " DATADIR=" + Chr(34) + gsDBSave + "\" + Chr(34)
+            sCommandLine = sCommandLine + " DATADIR=" + Chr(34) + gsDBSave + "\" + Chr(34)
         End If
         If Not (gsInstall = "") Then
-            gsComadLine = gsComadLine + " TARGETDIR=" + Chr(34) + gsInstall + "\" + Chr(34)
+            sCommandLine = sCommandLine + " TARGETDIR=" + Chr(34) + gsInstall + "\" + Chr(34)
         End If
 
         If Not (gsLog = "") Then
-            gsComadLine = gsComadLine + " /L*v " + Chr(34) + gsLog + Chr(34)
+            sCommandLine = sCommandLine + " /L*v " + Chr(34) + gsLog + Chr(34)
         End If
 
         '実行！
-        objProcessInfo.Arguments = gsComadLine
+        objProcessInfo.Arguments = sCommandLine
 
         ' Standard output is read to the end before waiting, so setup cannot block on a full
         ' output pipe while this form waits for it to exit.
