@@ -61,8 +61,8 @@ Public Class wfmInstaller_5
 
 
         'コマンドライン作成
-        Dim sCommandLine As String = "SAPWD=" + Chr(34) + gsPassword + Chr(34)
-        sCommandLine = sCommandLine + " INSTANCENAME=" + Chr(34) + gsInstans + Chr(34)
+        Dim sCommandLine As String = "SAPWD=" + ControlChars.Quote + gsPassword + ControlChars.Quote
+        sCommandLine = sCommandLine + " INSTANCENAME=" + ControlChars.Quote + gsInstans + ControlChars.Quote
         sCommandLine = sCommandLine + " DISABLENETWORKPROTOCOLS=" + gsNetwork
         ' Any mode other than "SQL" adds no SECURITYMODE switch, matching the Windows
         ' authentication label.
@@ -70,14 +70,14 @@ Public Class wfmInstaller_5
             sCommandLine = sCommandLine + " SECURITYMODE=SQL"
         End If
         If Not (gsDBSave = "") Then
-            sCommandLine = sCommandLine + " DATADIR=" + Chr(34) + gsDBSave + "\" + Chr(34)
+            sCommandLine = sCommandLine + " DATADIR=" + ControlChars.Quote + gsDBSave + "\" + ControlChars.Quote
         End If
         If Not (gsInstall = "") Then
-            sCommandLine = sCommandLine + " TARGETDIR=" + Chr(34) + gsInstall + "\" + Chr(34)
+            sCommandLine = sCommandLine + " TARGETDIR=" + ControlChars.Quote + gsInstall + "\" + ControlChars.Quote
         End If
 
         If Not (gsLog = "") Then
-            sCommandLine = sCommandLine + " /L*v " + Chr(34) + gsLog + Chr(34)
+            sCommandLine = sCommandLine + " /L*v " + ControlChars.Quote + gsLog + ControlChars.Quote
         End If
 
         '実行！
