@@ -30,9 +30,7 @@ Partial Public Class wfmInstaller_2
 
 	Private Sub cmdFolder1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFolder1.Click
 
-		Dim a As DialogResult
-		a = FolderBrowserDialog1.ShowDialog()
-		If a = DialogResult.OK Then
+		If FolderBrowserDialog1.ShowDialog() = DialogResult.OK Then
 			Me.txtTenkai.Text = FolderBrowserDialog1.SelectedPath
 		End If
 
@@ -40,9 +38,7 @@ Partial Public Class wfmInstaller_2
 
 	Private Sub cmdFolder2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFolder2.Click
 
-		Dim a As DialogResult
-		a = FolderBrowserDialog1.ShowDialog()
-		If a = DialogResult.OK Then
+		If FolderBrowserDialog1.ShowDialog() = DialogResult.OK Then
 			Me.txtInstallPath.Text = FolderBrowserDialog1.SelectedPath
 		End If
 

@@ -39,10 +39,8 @@ Partial Public Class wfmInstaller_4
 
     Private Sub cmdFolder1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFolder1.Click
 
-        Dim dr As DialogResult = FolderBrowserDialog1.ShowDialog
-
         ' On cancel the current path is kept.
-        If dr = Windows.Forms.DialogResult.OK Then
+        If FolderBrowserDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
             txtDBPath.Text = FolderBrowserDialog1.SelectedPath
         End If
 
