@@ -83,7 +83,6 @@ Partial Public Class wfmInstaller_2
 
 	Private Sub cmdNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNext.Click
 
-		Dim form As New wfmInstaller_3
 		Dim s As String
 		If Len(Trim(Me.txtTenkai.Text)) = 0 Then
 			MsgBox("展開した場所を入力してください。", MsgBoxStyle.Exclamation, "MSDE2000 Installer")

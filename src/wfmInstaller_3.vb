@@ -36,7 +36,6 @@ Public Class wfmInstaller_3
     End Sub
 
     Private Sub cmdNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNext.Click
-        Dim nextForm As New wfmInstaller_4
         ' Whitespace-only input counts as empty, but the match check below compares the untrimmed
         ' text.
         If IsDBNull(txtPassword.Text) Or Len(Trim(txtPassword.Text)) = 0 Then
